@@ -1,0 +1,21 @@
+Public Class KeyPadControl
+
+    Private Sub KeyPadControl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.Width = 124
+        Me.Dock = DockStyle.Left
+        ' Only keys inside pnKB at load get this handler; later ones stay inert.
+        For i As Integer = 0 To pnKB.Controls.Count - 1
+            AddHandler pnKB.Controls(i).Click, AddressOf Me.btTest
+        Next
+    End Sub
+
+    Private Sub btTest(sender As Object, e As EventArgs)
+        If sender.Name = "" Then
+            SendKeys.Send("{BS}")
+            Return
+        End If
+        ' Name goes through SendKeys syntax, so + ^ % ~ { act as codes.
+        SendKeys.Send(sender.Name)
+    End Sub
+
+End Class
