@@ -31,7 +31,7 @@ Partial Class AboutForm
         Me.DateLabel = New System.Windows.Forms.Label()
         Me.HeadingLabel = New System.Windows.Forms.Label()
         Me.SectionLabel = New System.Windows.Forms.Label()
-        Me.ContentView = New Machines.FolderImportControl()
+        Me.ContentView = New Machines.ComponentHost()
         Me.SuspendLayout()
         '
         'RightBorder
@@ -160,7 +160,7 @@ Partial Class AboutForm
 
     End Sub
     Friend WithEvents RightBorder As System.Windows.Forms.Panel
-    Friend WithEvents ContentView As Machines.FolderImportControl
+    Friend WithEvents ContentView As Machines.ComponentHost
     Friend WithEvents LeftBorder As System.Windows.Forms.Panel
     Friend WithEvents SubtitleLabel As System.Windows.Forms.Label
     Friend WithEvents TitleLabel As System.Windows.Forms.Label

@@ -16,13 +16,13 @@ Public NotInheritable Class ActivationPanel
     End Sub
 
     Private Sub UserControl1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
-        If Machines.modG.aki Or Machines.modG.akj Or Machines.modG.aka <> String.Empty Then
+        If Machines.modG.IsAutoLogin Or Machines.modG.AutomateAuth Or Machines.modG.EmailId <> String.Empty Then
             ProgressOverlay.ShowLogo()
             UnlockTimer.Enabled = True
         Else
             OptionsCheck.Visible = False
             OptionsCheck.Checked = True
-            OptionsCheck.Text = OptionsCheck.Text & " " & Machines.modG.ala
+            OptionsCheck.Text = OptionsCheck.Text & " " & ProductKeys.Instance.ProductKey
             ProgressOverlay.SetAutoStartVisible(False)
             InputArea.Visible = True
         End If
@@ -46,13 +46,13 @@ Public NotInheritable Class ActivationPanel
             If MessageModule.ShowMessage(ResourceStrings.zf(-1101558285), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
-            Machines.modG.aka = String.Empty
+            Machines.modG.EmailId = String.Empty
         End If
-        If Machines.modG.akj Then
-            Machines.modG.ale(ApplicationInstances.GetFormGroup().anq())
+        If Machines.modG.AutomateAuth Then
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().anq())
             Exit Sub
         End If
-        Machines.modG.ale(ApplicationInstances.GetFormGroup().ank())
+        Machines.modG.Show(ApplicationInstances.GetFormGroup().ank())
     End Sub
 
     Private Sub OptionsCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptionsCheck.CheckedChanged
@@ -74,7 +74,7 @@ Public NotInheritable Class ActivationPanel
             ProsesGantiSINoo = True
             PasswordBox.ReadOnly = True
             OptionsCheck.Enabled = False
-            Machines.modG.aka = LCase(PasswordBox.Text.Trim)
+            Machines.modG.EmailId = LCase(PasswordBox.Text.Trim)
             CodeLabel.Visible = False
             CodeBox.Visible = False
             MessageLabel.Text = "Please wait"
@@ -88,8 +88,8 @@ Public NotInheritable Class ActivationPanel
         SINooBaru = CStr(Machines.modG.are())
 
         Dim p As New SmtpConfig("mailer@sender.example", "YOUR_SMTP_PASSWORD", "Mailer", 587, True)
-        Dim Recipients() As String = {Machines.modG.aka}
-        Dim Subject As String = "Request Ganti SI Number - " & Machines.modG.ala
+        Dim Recipients() As String = {Machines.modG.EmailId}
+        Dim Subject As String = "Request Ganti SI Number - " & ProductKeys.Instance.ProductKey
         Dim Body As String = "Request Ganti SI Number " & " - " & SINooBaru
         bool = p.cg(Recipients, Subject, Body, Nothing)
     End Sub
@@ -151,10 +151,10 @@ Public NotInheritable Class ActivationPanel
     End Sub
 
     Private Sub ProgressOverlay_Closed() Handles ProgressOverlay.Closed
-        If Machines.modG.akj Then
-            Machines.modG.ale(ApplicationInstances.GetFormGroup().ani())
+        If Machines.modG.AutomateAuth Then
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().ani())
         Else
-            Machines.modG.ale(ApplicationInstances.GetFormGroup().ano())
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().ano())
         End If
     End Sub
 
@@ -169,26 +169,26 @@ Public NotInheritable Class ActivationPanel
     Private Sub DataLoadWorker_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles DataLoadWorker.DoWork
         MsgSINoo = String.Empty
         Dim p As New Cipher
-        p.cp(Cipher.CodecMode.Des)
-        Dim dt As DataTable = SharedHelpers.QueryTable(ResourceStrings.zf(-1101554957) & SharedHelpers.ServerRootPath & ResourceStrings.zf(-1101554996) & p.cp(Machines.modG.ala).Replace("'", "''") & ResourceStrings.zf(-1101548376))
+        p.setCryptoLevel = Cipher.CodecMode.Des
+        Dim dt As DataTable = SharedHelpers.QueryTable(ResourceStrings.zf(-1101554957) & SharedHelpers.ServerRootPath & ResourceStrings.zf(-1101554996) & p.EncryptString(ProductKeys.Instance.ProductKey).Replace("'", "''") & ResourceStrings.zf(-1101548376))
         If SharedHelpers.HasRows(dt) Then
             Try
-                Dim message() As String = p.cq(CStr(dt.Rows(0)(ResourceStrings.zf(-1101548096)))).Split(CChar(SharedHelpers.FieldSeparator))
+                Dim message() As String = p.DecryptString(CStr(dt.Rows(0)(ResourceStrings.zf(-1101548096)))).Split(CChar(SharedHelpers.FieldSeparator))
                 MsgSINoo = message(3)
-                Machines.modG.aka = MsgSINoo
+                Machines.modG.EmailId = MsgSINoo
             Catch ex As Exception
                 MsgSINoo = String.Empty
-                Machines.modG.aka = String.Empty
+                Machines.modG.EmailId = String.Empty
             End Try
         End If
         ProgressOverlay.EnsureMinimumElapsed(10)
     End Sub
 
     Private Sub DataLoadWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles DataLoadWorker.RunWorkerCompleted
-        If Machines.modG.aka = String.Empty Then
+        If Machines.modG.EmailId = String.Empty Then
             MessageLabel.Text = "Permintaan tidak dapat terdata di sistem"
         Else
-            PasswordBox.Text = Machines.modG.aka
+            PasswordBox.Text = Machines.modG.EmailId
             InputArea.Visible = True
 
             ProgressOverlay.HideLogo()
@@ -208,8 +208,8 @@ Public NotInheritable Class ActivationPanel
         OptionsBarPanel.Visible = False
         OptionsCheck.Visible = False
         OptionsCheck.Checked = True
-        OptionsCheck.Text = OptionsCheck.Text & " " & Machines.modG.ala
-        If Machines.modG.akj = False Then
+        OptionsCheck.Text = OptionsCheck.Text & " " & ProductKeys.Instance.ProductKey
+        If Machines.modG.AutomateAuth = False Then
             ProgressOverlay.SetAutoStartVisible(False)
         End If
         WarningLabel.Visible = False

@@ -10,12 +10,12 @@ Public Class KeyPadControl
     End Sub
 
     Private Sub btTest(sender As Object, e As EventArgs)
-        If sender.Name = "" Then
+        If sender.Text = "" Then
             SendKeys.Send("{BS}")
             Return
         End If
-        ' Name goes through SendKeys syntax, so + ^ % ~ { act as codes.
-        SendKeys.Send(sender.Name)
+        ' Text goes through SendKeys syntax, so + ^ % ~ { act as codes.
+        SendKeys.Send(sender.Text)
     End Sub
 
 End Class

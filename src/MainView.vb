@@ -15,7 +15,7 @@ Public Class MainView
         modG.ResultsOnly = False
         modG.SelectedLabName = sender.Text
         modG.SelectedLabServerID = sender.Tag
-        modG.SelectedLabDecryptedServerID = modG.DecryptString(sender.Text).GetText()
+        modG.SelectedLabDecryptedServerID = modG.DecryptString(sender.Text)
         ' Disabling the panel blocks another button click while the worker runs, since
         ' RunWorkerAsync throws if the worker is already busy.
         MainPanel.Enabled = False
@@ -33,7 +33,7 @@ Public Class MainView
         modG.GSYNC = SettingsBar.AutoStartCheckBox.Checked
         modG.SelectedLabName = sender.Text
         modG.SelectedLabServerID = sender.Tag
-        modG.SelectedLabDecryptedServerID = modG.DecryptString(sender.Text).GetText()
+        modG.SelectedLabDecryptedServerID = modG.DecryptString(sender.Text)
         modG.Syncing = True
         modG.ConnToTest = False
         modG.ResultsOnly = False
@@ -66,13 +66,13 @@ Public Class MainView
             .SettingsBar.HideLogo()
 
             If modG.Syncing Or modG.ResultsOnly Then
-                Call modG.RunSyncForm(ApplicationInstances.GetFormGroup().SyncResults())
+                Call modG.Show(ApplicationInstances.GetFormGroup().SyncResults())
             End If
             If modG.ConnToTest Then
                 If modG.GSYNC Then
-                    Call modG.RunSyncForm(ApplicationInstances.GetFormGroup().SyncConnection())
+                    Call modG.Show(ApplicationInstances.GetFormGroup().SyncConnection())
                 Else
-                    Call modG.RunSyncForm(ApplicationInstances.GetFormGroup().SyncCriteria())
+                    Call modG.Show(ApplicationInstances.GetFormGroup().SyncCriteria())
                 End If
             End If
         End With
@@ -84,7 +84,7 @@ Public Class MainView
     ''' lands below the rows already added. Active labs therefore list first, each group in reverse
     ''' array order.
     ''' </summary>
-    Private Sub modLab_Click(sender As Object, e As System.EventArgs)
+    Private Sub modLab_Click(sender As Object, e As System.EventArgs) Handles Me.Load
         Dim H As Panel
         Dim i As Integer
         ' LabsSyncAs must have an entry at every index of ArrSyncLab.
@@ -192,6 +192,6 @@ Public Class MainView
     ''' Closing the settings bar opens the settings editor.
     ''' </summary>
     Private Sub SettingsBar_Closed() Handles SettingsBar.Closed
-        modG.RunSyncForm(ApplicationInstances.GetFormGroup().EditSettings())
+        modG.Show(ApplicationInstances.GetFormGroup().EditSettings())
     End Sub
 End Class

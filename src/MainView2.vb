@@ -10,7 +10,7 @@ Public NotInheritable Class MainView2
         MessageLabel.Text = String.Empty
         If EnableCheck.Checked Then
             Machines.modG.YamahaSet = True
-            Machines.modG.frmOption(My.Forms.MainForm)
+            Machines.modG.Show(My.Forms.MainForm)
         Else
             MessageLabel.Text = "Notice! you have to select ip"
         End If

@@ -1,5 +1,5 @@
 ''' <summary>
-''' One shared MsgBoxWin is reused for every message, so each call must reset its buttons.
+''' One shared ConfirmForm is reused for every message, so each call must reset its buttons.
 ''' </summary>
 Public Module MessageModule
 
@@ -10,57 +10,57 @@ Public Module MessageModule
         ' a default button flag falls to Case Else and shows Ok.
         Select Case vbMsgBox
             Case MsgBoxStyle.Critical
-                MsgBoxWin.DS.IsCritical = True
-                MsgBoxWin.DS.MessageButton.Visible = False
-                MsgBoxWin.DS.ConfirmButton.Visible = False
-                MsgBoxWin.DS.ExitButton.Visible = True
-                MsgBoxWin.DS.ExitButton.TabIndex = 0
-                MsgBoxWin.DS.ExitButton.Focus()
+                ConfirmForm.InfoPanel.IsCritical = True
+                ConfirmForm.InfoPanel.MessageButton.Visible = False
+                ConfirmForm.InfoPanel.ConfirmButton.Visible = False
+                ConfirmForm.InfoPanel.ExitButton.Visible = True
+                ConfirmForm.InfoPanel.ExitButton.TabIndex = 0
+                ConfirmForm.InfoPanel.ExitButton.Focus()
 
             Case MsgBoxStyle.YesNo
 
                 'Code for checking <<Continue>> gets clicked or <<Stop>> gets clicked
 
-                MsgBoxWin.DS.IsCritical = False
-                MsgBoxWin.DS.ConfirmButton.Text = "Stop"
-                MsgBoxWin.DS.MessageButton.Text = "Continue"
-                MsgBoxWin.DS.MessageButton.Visible = True
-                MsgBoxWin.DS.ConfirmButton.Visible = True
-                MsgBoxWin.DS.ExitButton.Visible = False
-                MsgBoxWin.DS.MessageButton.TabIndex = 0
-                MsgBoxWin.DS.MessageButton.Focus()
+                ConfirmForm.InfoPanel.IsCritical = False
+                ConfirmForm.InfoPanel.ConfirmButton.Text = "Stop"
+                ConfirmForm.InfoPanel.MessageButton.Text = "Continue"
+                ConfirmForm.InfoPanel.MessageButton.Visible = True
+                ConfirmForm.InfoPanel.ConfirmButton.Visible = True
+                ConfirmForm.InfoPanel.ExitButton.Visible = False
+                ConfirmForm.InfoPanel.MessageButton.TabIndex = 0
+                ConfirmForm.InfoPanel.MessageButton.Focus()
 
             ' Same buttons as YesNo, but Stop gets the focus.
             Case MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
 
                 'Code for checking <<Continue>> gets clicked or <<Stop>> gets clicked
 
-                MsgBoxWin.DS.IsCritical = False
-                MsgBoxWin.DS.ConfirmButton.Text = "Stop"
-                MsgBoxWin.DS.MessageButton.Text = "Continue"
-                MsgBoxWin.DS.MessageButton.Visible = True
-                MsgBoxWin.DS.ConfirmButton.Visible = True
-                MsgBoxWin.DS.ExitButton.Visible = False
-                MsgBoxWin.DS.ConfirmButton.TabIndex = 0
-                MsgBoxWin.DS.ConfirmButton.Focus()
+                ConfirmForm.InfoPanel.IsCritical = False
+                ConfirmForm.InfoPanel.ConfirmButton.Text = "Stop"
+                ConfirmForm.InfoPanel.MessageButton.Text = "Continue"
+                ConfirmForm.InfoPanel.MessageButton.Visible = True
+                ConfirmForm.InfoPanel.ConfirmButton.Visible = True
+                ConfirmForm.InfoPanel.ExitButton.Visible = False
+                ConfirmForm.InfoPanel.ConfirmButton.TabIndex = 0
+                ConfirmForm.InfoPanel.ConfirmButton.Focus()
 
 
             Case Else
-                MsgBoxWin.DS.IsCritical = False
-                MsgBoxWin.DS.ConfirmButton.Text = "Ok"
-                MsgBoxWin.DS.MessageButton.Visible = False
-                MsgBoxWin.DS.ConfirmButton.Visible = True
-                MsgBoxWin.DS.ExitButton.Visible = False
+                ConfirmForm.InfoPanel.IsCritical = False
+                ConfirmForm.InfoPanel.ConfirmButton.Text = "Ok"
+                ConfirmForm.InfoPanel.MessageButton.Visible = False
+                ConfirmForm.InfoPanel.ConfirmButton.Visible = True
+                ConfirmForm.InfoPanel.ExitButton.Visible = False
 
 
         End Select
 
         ' Reset first so an earlier answer is not returned if no button sets one.
-        MsgBoxWin.Response = MsgBoxResult.Cancel
-        MsgBoxWin.LblCaption.Text = sMsg
-        MsgBoxWin.ShowDialog()
+        ConfirmForm.response = MsgBoxResult.Cancel
+        ConfirmForm.MessageLabel.Text = sMsg
+        ConfirmForm.ShowDialog()
 
-        Return MsgBoxWin.Response
+        Return ConfirmForm.response
     End Function
 
     ''' <summary>
@@ -108,9 +108,9 @@ Public Module MessageModule
                 NotifyDesktop = True
 
                 'get the code..
-                WinLogin.CashDesk.lblCode.Text = ProductKeys.Instance.ProductKey
+                StartupNotice.NoticeView.CodeLabel.Text = ProductKeys.Instance.ProductKey
 
-                HideControls(WinLogin)
+                HideControls(StartupNotice)
 
                 'successfull auto login
                 Return True

@@ -3,7 +3,7 @@ Imports System.Net.NetworkInformation
 Public NotInheritable Class NetworkInfoView
     Inherits System.Windows.Forms.UserControl
 
-    Private Sub NetworkInfoView_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NetworkInfoView_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         InterfaceList.Items.Clear()
         For i = 0 To modG.SEDeviceName.Count - 1

@@ -29,7 +29,7 @@ Partial Class SecondaryForm
         Me.ThirdDetailLabel = New System.Windows.Forms.Label()
         Me.SecondDetailLabel = New System.Windows.Forms.Label()
         Me.FirstDetailLabel = New System.Windows.Forms.Label()
-        Me.ContentView = New Machines.DataExportControl()
+        Me.ContentView = New Machines.DataPanel()
         Me.FooterLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -144,7 +144,7 @@ Partial Class SecondaryForm
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ContentView As Machines.DataExportControl
+    Friend WithEvents ContentView As Machines.DataPanel
     Friend WithEvents RightBorder As System.Windows.Forms.Panel
     Friend WithEvents LeftBorder As System.Windows.Forms.Panel
     Friend WithEvents HeadingLabel As System.Windows.Forms.Label

@@ -20,4 +20,34 @@ Public Class SmtpConfig
         blnEnableSSL = EnableSSL
     End Sub
 
+    ''' <summary>
+    ''' Sends the message to every recipient; True when it was sent, False on any failure.
+    ''' </summary>
+    Public Function cg(ByVal recipients() As String, ByVal subject As String, ByVal body As String, ByVal attachments() As String) As Boolean
+        Try
+            Using message As New MailMessage()
+                message.From = New MailAddress(strUserName)
+                For Each recipient As String In recipients
+                    message.To.Add(recipient)
+                Next
+                message.Subject = subject
+                message.Body = body
+                If attachments IsNot Nothing Then
+                    For Each attachment As String In attachments
+                        message.Attachments.Add(New Attachment(attachment))
+                    Next
+                End If
+                Using client As New SmtpClient(strSMTP, intPort)
+                    client.EnableSsl = blnEnableSSL
+                    client.Credentials = New System.Net.NetworkCredential(strUserName, strPassword)
+                    client.Send(message)
+                End Using
+            End Using
+            Return True
+        Catch ex As Exception
+            Console.WriteLine(ex.Message)
+            Return False
+        End Try
+    End Function
+
 End Class

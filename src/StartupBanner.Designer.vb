@@ -30,7 +30,7 @@ Partial Class StartupBanner
         Me.TitleLabel = New System.Windows.Forms.Label()
         Me.ThirdDetailLabel = New System.Windows.Forms.Label()
         Me.FourthDetailLabel = New System.Windows.Forms.Label()
-        Me.BannerView = New ShutdownControl()
+        Me.BannerView = New MacGuardView()
         Me.FooterLabel = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -159,7 +159,7 @@ Partial Class StartupBanner
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents BannerView As ShutdownControl
+    Friend WithEvents BannerView As MacGuardView
     Friend WithEvents RightEdgePanel As Panel
     Friend WithEvents LeftEdgePanel As Panel
     Friend WithEvents PrimaryDetailLabel As Label

@@ -151,7 +151,7 @@ Public Class TitleBarControl
             sender.BackColor = Color.Black
         End If
 
-        sender.Visible = IIf(sender.Checked, Color.Green, Color.LightPink)
+        sender.ForeColor = IIf(sender.Checked, Color.Green, Color.LightPink)
     End Sub
 
     Private Sub TitleBarControl_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint

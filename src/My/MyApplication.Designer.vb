@@ -4,7 +4,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.Machines.Form1
+            Me.MainForm = Global.Machines.MainForm
         End Sub
     End Class
 End Namespace
