@@ -11,4 +11,4 @@ as_postgres "-tc \"SELECT 1 FROM pg_roles WHERE rolname='machines'\"" | grep -q 
   as_postgres "-c \"CREATE ROLE machines LOGIN PASSWORD 'machines'\""
 as_postgres "-tc \"SELECT 1 FROM pg_database WHERE datname='machines'\"" | grep -q 1 ||
   as_postgres "-c \"CREATE DATABASE machines OWNER machines\""
-PGPASSWORD=machines psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U machines -d machines -f db/schema.sql
+PGOPTIONS=--client-min-messages=warning PGPASSWORD=machines psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U machines -d machines -f db/schema.sql
