@@ -64,6 +64,7 @@ Public Class MainView
     Private Sub Worker_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
         With Me
             .SettingsBar.HideLogo()
+            .MainPanel.Enabled = True
 
             If modG.Syncing Or modG.ResultsOnly Then
                 Call modG.Show(ApplicationInstances.GetFormGroup().SyncResults())

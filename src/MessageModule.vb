@@ -15,7 +15,7 @@ Public Module MessageModule
                 ConfirmForm.InfoPanel.ConfirmButton.Visible = False
                 ConfirmForm.InfoPanel.ExitButton.Visible = True
                 ConfirmForm.InfoPanel.ExitButton.TabIndex = 0
-                ConfirmForm.InfoPanel.ExitButton.Focus()
+                ConfirmForm.ActiveControl = ConfirmForm.InfoPanel.ExitButton
 
             Case MsgBoxStyle.YesNo
 
@@ -28,7 +28,7 @@ Public Module MessageModule
                 ConfirmForm.InfoPanel.ConfirmButton.Visible = True
                 ConfirmForm.InfoPanel.ExitButton.Visible = False
                 ConfirmForm.InfoPanel.MessageButton.TabIndex = 0
-                ConfirmForm.InfoPanel.MessageButton.Focus()
+                ConfirmForm.ActiveControl = ConfirmForm.InfoPanel.MessageButton
 
             ' Same buttons as YesNo, but Stop gets the focus.
             Case MsgBoxStyle.YesNo Or MsgBoxStyle.DefaultButton2
@@ -42,7 +42,7 @@ Public Module MessageModule
                 ConfirmForm.InfoPanel.ConfirmButton.Visible = True
                 ConfirmForm.InfoPanel.ExitButton.Visible = False
                 ConfirmForm.InfoPanel.ConfirmButton.TabIndex = 0
-                ConfirmForm.InfoPanel.ConfirmButton.Focus()
+                ConfirmForm.ActiveControl = ConfirmForm.InfoPanel.ConfirmButton
 
 
             Case Else
