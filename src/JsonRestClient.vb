@@ -45,7 +45,7 @@ Public NotInheritable Class JsonRestClient
         Catch ex As Exception
             ' Only connection failures get this message; any other exception falls through and
             ' returns an empty string.
-            If ex.Message.Contains("Unable to connect to the remote server") Then
+            If TypeOf ex Is WebException AndAlso CType(ex, WebException).Status = WebExceptionStatus.ConnectFailure Then
                 Return "Error connecting to server, Please check your connection!!!"
             End If
         End Try

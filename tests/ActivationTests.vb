@@ -1,0 +1,114 @@
+Imports System.IO
+Imports System.Text.RegularExpressions
+
+Public Class ActivationTests
+    Public Sub New()
+        Home()
+        Run(Sub()
+                modG.IsAutoLogin = False
+                modG.AutomateAuth = False
+                modG.EmailId = String.Empty
+                modG.AutoAlloc = False
+            End Sub)
+    End Sub
+
+    Private Function Open(Optional ByVal autoAlloc As Boolean = False) As ActivationPanel
+        Return Run(Function()
+                       modG.AutoAlloc = autoAlloc
+                       Dim screen As New StartupNotice
+                       modG.Show(screen)
+                       Return screen.NoticeView
+                   End Function)
+    End Function
+
+    ''' <summary>
+    ''' The SI number of the newest mail the SMTP stand-in received for the address.
+    ''' </summary>
+    Private Function MailedNumber(ByVal address As String) As String
+        Dim folder As String = Path.Combine(RepoRoot, ".run", "mail")
+        Dim deadline As Date = Now.AddSeconds(20)
+        Do
+            Dim mail As String = Directory.GetFiles(folder).OrderByDescending(Function(f) f).Select(Function(f) File.ReadAllText(f)).FirstOrDefault(Function(m) m.Contains("To: " & address))
+            If mail IsNot Nothing Then Return Regex.Match(mail, "SI Number  - (\d{6})").Groups(1).Value
+            If Now > deadline Then Throw New TimeoutException(address)
+            Threading.Thread.Sleep(100)
+        Loop
+    End Function
+
+    Private Function Submit(ByVal panel As ActivationPanel, ByVal address As String) As String
+        Run(Sub()
+                panel.PasswordBox.Text = address
+                panel.ActivateButton.PerformClick()
+            End Sub)
+        WaitUntil(Function() panel.ActivateButton.Visible)
+        Return Run(Function() panel.MessageLabel.Text)
+    End Function
+
+    Private Function Confirm(ByVal panel As ActivationPanel, ByVal code As String) As String
+        Return Run(Function()
+                       panel.CodeBox.Text = code
+                       panel.ProgressOverlay.MessageButton.PerformClick()
+                       Return panel.MessageLabel.Text
+                   End Function)
+    End Function
+
+    <Fact>
+    Public Sub SubmitMailsANewSiNumberAndOnlyThatNumberOpensMainForm()
+        Dim panel As ActivationPanel = Open(autoAlloc:=True)
+        Assert.Equal(ResourceStrings.zf(-1101558385), Confirm(panel, "123456"))
+        Dim address As String = "hand" & Now.Ticks & "@lab.example"
+        Assert.StartsWith("Sukses Request SI Number", Submit(panel, address))
+        Assert.True(Run(Function() panel.CodeBox.Visible AndAlso panel.CountdownTimer.Enabled))
+        Dim number As String = MailedNumber(address)
+        Assert.Equal(ResourceStrings.zf(-1101558376), Confirm(panel, If(number = "100000", "100001", "100000")))
+        Assert.Same(panel.ParentForm, Current())
+        Confirm(panel, number)
+        Assert.Same(FormOf(Function(g) g.MainForm()), Current())
+    End Sub
+
+    <Fact>
+    Public Sub ConfirmWithoutTheCodeAsksToContinue()
+        Dim panel As ActivationPanel = Open()
+        Run(Sub() modG.EmailId = "kept@lab.example")
+        Answer(Of Boolean)(Sub(dialog) dialog.InfoPanel.ConfirmButton.PerformClick(), Function() Confirm(panel, "") IsNot Nothing)
+        Assert.Same(panel.ParentForm, Current())
+        Answer(Of Boolean)(Sub(dialog) dialog.InfoPanel.MessageButton.PerformClick(), Function() Confirm(panel, "") IsNot Nothing)
+        Assert.Equal(String.Empty, modG.EmailId)
+        Assert.Same(FormOf(Function(g) g.MainForm()), Current())
+    End Sub
+
+    <Fact>
+    Public Sub AFailedSendSaysSoAndResetsTheForm()
+        Dim panel As ActivationPanel = Open()
+        Assert.Equal("Gagal Request SI Number. Refresh aplikasi.", Submit(panel, "no address"))
+        Assert.Equal("Submit|False|False|True", Run(Function() panel.ActivateButton.Text & "|" & panel.PasswordBox.ReadOnly & "|" & panel.CodeBox.Visible & "|" & panel.OptionsCheck.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub StopGoesBackToTheNetworkScreen()
+        Dim panel As ActivationPanel = Open()
+        Run(Sub() panel.ProgressOverlay.ConfirmButton.PerformClick())
+        Assert.Same(FormOf(Function(g) g.EditSettings()), Current())
+    End Sub
+
+    <Fact>
+    Public Sub AKnownEmailIsMailedByItself()
+        Dim address As String = "auto" & Now.Ticks & "@lab.example"
+        Run(Sub() modG.EmailId = address)
+        Dim panel As ActivationPanel = Open()
+        Assert.Matches("^\d{6}$", MailedNumber(address))
+        Assert.Equal(address, Run(Function() panel.PasswordBox.Text))
+    End Sub
+
+    <Fact>
+    Public Sub AutomaticLoginWithoutEmailCannotBeFound()
+        Run(Sub() modG.AutomateAuth = True)
+        Try
+            Dim panel As ActivationPanel = Open()
+            WaitUntil(Function() panel.MessageLabel.Text = "Permintaan tidak dapat terdata di sistem")
+            Assert.Equal(String.Empty, modG.EmailId)
+        Finally
+            Run(Sub() modG.AutomateAuth = False)
+        End Try
+    End Sub
+End Class
