@@ -96,11 +96,11 @@ Public Module modG
     End Function
 
     ''' <summary>
-    ''' Hides the text boxes, buttons and check boxes of the form, so an automatic login shows none.
+    ''' Hides the check boxes of the form (the options tick and the AutoAlloc toggle); buttons and text boxes stay.
     ''' </summary>
     Public Sub HideControls(ByVal parent As Control)
         For Each child As Control In parent.Controls
-            If TypeOf child Is TextBox Or TypeOf child Is Button Or TypeOf child Is CheckBox Then child.Visible = False
+            If TypeOf child Is CheckBox Then child.Visible = False
             HideControls(child)
         Next
     End Sub

@@ -10,11 +10,12 @@ Friend Module ProgramUi
     Private ReadOnly mainWindow As Form = Start()
 
     Private Function Start() As Form
+        ' Now is read first: Mono can deadlock when two threads set up its culture data at once.
+        Dim deadline As Date = Now.AddSeconds(30)
         Dim starter As New Thread(Sub() AppLauncher.StartApplication(New String() {}))
         starter.SetApartmentState(ApartmentState.STA)
         starter.IsBackground = True
         starter.Start()
-        Dim deadline As Date = Now.AddSeconds(30)
         Do
             Dim shown As Form = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
             If shown IsNot Nothing AndAlso shown.IsHandleCreated AndAlso shown.Visible Then Return shown
