@@ -224,8 +224,8 @@ Partial Friend Module AssemblyLoader
                     End Try
                 End If
 
-                ' Save the assembly loaded into our list.
-                cache.Add(resourceName, loaded)
+                ' Save the assembly loaded into our list; a failed load is tried again next time.
+                If loaded IsNot Nothing Then cache.Add(resourceName, loaded)
 
             End If
 

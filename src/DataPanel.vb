@@ -53,12 +53,14 @@ Partial Public NotInheritable Class DataPanel
         fs = New FileStream(fileName, FileMode.Open)
 
         bnr = New Runtime.Serialization.Formatters.Binary.BinaryFormatter
-        modG.Cabinet = New CabinetInfo
+        bnr.Binder = New DataFileBinder
+        Dim loaded As New CabinetInfo
 
         Try
 
-            modG.Cabinet.Product(CType(bnr.Deserialize(fs), clProductData))
-            modG.Cabinet.Files(CType(bnr.Deserialize(fs), List(Of clFileInfo)))
+            loaded.Product(CType(bnr.Deserialize(fs), clProductData))
+            loaded.Files(CType(bnr.Deserialize(fs), List(Of clFileInfo)))
+            modG.Cabinet = loaded
 
 
             Return True
@@ -94,6 +96,7 @@ Partial Public NotInheritable Class DataPanel
         fs = New FileStream(fileName, FileMode.Open)
 
         bnr = New Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        bnr.Binder = New DataFileBinder
 
         Try
 

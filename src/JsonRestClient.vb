@@ -18,11 +18,10 @@ Public NotInheritable Class JsonRestClient
         If RetJSON = String.Empty Then
             Obj = New Machines.DbUserList
         Else
-            ' Everything before the first "{" is treated as a prefix; Replace removes every
-            ' occurrence of that text, not only the leading one.
+            ' Everything before the first "{" is treated as a prefix and cut off.
             Dim prefix As String = RetJSON.Split("{"c)(0)
             If prefix <> String.Empty Then
-                RetJSON = RetJSON.Replace(prefix, String.Empty)
+                RetJSON = RetJSON.Substring(prefix.Length)
             End If
             Obj = Serializer.Deserialize(Of Machines.DbUserList)(RetJSON)
         End If
@@ -35,12 +34,11 @@ Public NotInheritable Class JsonRestClient
         Dim responseData As Byte()
         Try
             client.Headers(HttpRequestHeader.ContentType) = "application/json"
-            data = Encoding.Default.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(jsonData, Newtonsoft.Json.Formatting.Indented))
+            data = Encoding.UTF8.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(jsonData, Newtonsoft.Json.Formatting.Indented))
             responseData = client.UploadData(haServerName, "POST", data)
-            response = Encoding.Default.GetString(responseData)
+            response = Encoding.UTF8.GetString(responseData)
             Console.WriteLine(response)
 
-            client.Dispose()
             Return response
         Catch ex As Exception
             ' Only connection failures get this message; any other exception falls through and
@@ -48,6 +46,8 @@ Public NotInheritable Class JsonRestClient
             If TypeOf ex Is WebException AndAlso CType(ex, WebException).Status = WebExceptionStatus.ConnectFailure Then
                 Return "Error connecting to server, Please check your connection!!!"
             End If
+        Finally
+            client.Dispose()
         End Try
         Return String.Empty
     End Function
@@ -59,17 +59,18 @@ Public NotInheritable Class JsonRestClient
         Dim Serializer As New System.Web.Script.Serialization.JavaScriptSerializer
         Try
             client.Headers(HttpRequestHeader.ContentType) = "application/json"
-            data = Encoding.Default.GetBytes(Serializer.Serialize(jsonData))
+            data = Encoding.UTF8.GetBytes(Serializer.Serialize(jsonData))
             responseData = client.UploadData(haServerName, "POST", data)
-            response = Encoding.Default.GetString(responseData)
+            response = Encoding.UTF8.GetString(responseData)
             Console.WriteLine(response)
 
-            client.Dispose()
             Return response
         Catch ex As Exception
             ' Any failure, including a non-success HTTP status from UploadData, returns an empty
             ' string.
             Console.WriteLine(ex.Message)
+        Finally
+            client.Dispose()
         End Try
         Return String.Empty
     End Function

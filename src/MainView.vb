@@ -65,6 +65,11 @@ Public Class MainView
         With Me
             .SettingsBar.HideLogo()
             .MainPanel.Enabled = True
+            ' A failed lab query shows its error and opens no screen.
+            If e.Error IsNot Nothing Then
+                MessageModule.ShowMessage(e.Error.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
 
             If modG.Syncing Or modG.ResultsOnly Then
                 Call modG.Show(ApplicationInstances.GetFormGroup().SyncResults())
@@ -88,6 +93,8 @@ Public Class MainView
     Private Sub modLab_Click(sender As Object, e As System.EventArgs) Handles Me.Load
         Dim H As Panel
         Dim i As Integer
+        ' Rows built by an earlier run are cleared, so each lab is listed once.
+        MainPanel.Controls.Clear()
         ' LabsSyncAs must have an entry at every index of ArrSyncLab.
         For i = modG.ArrSyncLab.Count - 1 To 0 Step -1
             If modG.ArrSyncLab(i) <> String.Empty Then

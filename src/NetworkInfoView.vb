@@ -59,7 +59,7 @@ Public NotInheritable Class NetworkInfoView
         Try
 
             ' Any failure here leaves the caption blank, which the confirm check rejects.
-            CaptionLabel.Text = InterfaceComboBox.SelectedItem.GetValue(ResourceStrings.GetString(-1101548099)).ToString
+            CaptionLabel.Text = InterfaceComboBox.SelectedItem.Item(ResourceStrings.GetString(-1101548099)).ToString
 
         Catch ex As Exception
 

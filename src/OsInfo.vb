@@ -118,15 +118,15 @@ Public NotInheritable Class OsInfo
                         Case &H12
                             _osString = "Windows Cluster Server"
                         Case &H8
-                            _osString = "Windows 2000 Datacenter Edition"
+                            _osString = "Windows Server 2008 Datacenter"
                         Case &HC
                             _osString = "Windows Datacenter ( without Hyper-V )"
                         Case &H4
-                            _osString = "Windows Server 2003, Enterprise Edition"
+                            _osString = "Windows Enterprise"
                         Case &H1B
                             _osString = "Windows Enterprise N"
                         Case &HA
-                            _osString = "Windows NT 4.0 Server Enterprise Edition"
+                            _osString = "Windows Server 2008 Enterprise"
                         Case &HE
                             _osString = "Windows Server 2008 Enterprise without Hyper-V"
                         Case &H29
@@ -158,7 +158,7 @@ Public NotInheritable Class OsInfo
                         Case &H9
                             _osString = "Windows Vista Small Business Edition;"
                         Case &H7
-                            _osString = "Windows NT 4.0 Server"
+                            _osString = "Windows Server 2008 Standard"
                         Case &HD
                             _osString = "Windows Small Business Server"
                         Case &H28

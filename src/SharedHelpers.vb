@@ -10,21 +10,16 @@ Public Module SharedHelpers
     Public Const FieldSeparator As String = "|"
 
     ''' <summary>
-    ''' The rows the query returns; Nothing when the query fails.
+    ''' The rows the query returns; a failed query throws its error to the caller's worker.
     ''' </summary>
     Public Function QueryTable(ByVal sql As String) As DataTable
-        Try
-            Using connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Machines").ConnectionString)
-                Using adapter As New NpgsqlDataAdapter(sql, connection)
-                    Dim table As New DataTable
-                    adapter.Fill(table)
-                    Return table
-                End Using
+        Using connection As New NpgsqlConnection(ConfigurationManager.ConnectionStrings("Machines").ConnectionString)
+            Using adapter As New NpgsqlDataAdapter(sql, connection)
+                Dim table As New DataTable
+                adapter.Fill(table)
+                Return table
             End Using
-        Catch ex As Exception
-            Console.WriteLine(ex.Message)
-            Return Nothing
-        End Try
+        End Using
     End Function
 
     Public Function HasRows(ByVal table As DataTable) As Boolean

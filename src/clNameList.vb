@@ -51,6 +51,7 @@ Public NotInheritable Class clNameIDList
 
     Public Function Load() As Boolean
         Dim mySerializer = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        mySerializer.Binder = New DataFileBinder
         Dim fs As IO.FileStream = Nothing
         Dim br As New clNameIDList
 

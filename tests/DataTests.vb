@@ -42,7 +42,20 @@ Public Class DataTests
         Dim broken As String = Path.Combine(folder, "broken.bin")
         File.WriteAllText(broken, "not a cabinet")
         Assert.False(panel.LoadData(broken))
+        Assert.False(panel.LoadData(Foreign()))
+        Assert.False(ForeignRecord.Built)
     End Sub
+
+    ''' <summary>
+    ''' A file that holds a type of another assembly, which a data file never holds.
+    ''' </summary>
+    Private Function Foreign() As String
+        Dim file As String = Path.Combine(folder, "foreign.bin")
+        Using stream As New FileStream(file, FileMode.Create)
+            Call New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Serialize(stream, New ForeignRecord)
+        End Using
+        Return file
+    End Function
 
     <Fact>
     Public Sub NameListSavesAndLoadsAndAMissingFileKeepsTheItems()
@@ -57,6 +70,9 @@ Public Class DataTests
         Assert.Equal("North Lab/12", loaded.GetItems().Select(Function(n) n.GetName() & "/" & n.GetId()).Single())
         loaded.filename = Path.Combine(folder, "none.bin")
         Assert.False(loaded.Load())
+        loaded.filename = Foreign()
+        Assert.False(loaded.Load())
+        Assert.False(ForeignRecord.Built)
         Assert.Equal(1, loaded.GetItems().Count)
     End Sub
 
@@ -78,5 +94,15 @@ Public Class DataTests
         Assert.Equal(config.Thumbnail, config.Snapshot)
         Assert.Throws(Of FileNotFoundException)(Function() config.TryLoadCamera(Path.Combine(folder, "none.png")))
         Assert.Throws(Of NullReferenceException)(Function() config.ImageToPng())
+    End Sub
+End Class
+
+<Serializable()>
+Public Class ForeignRecord
+    Public Shared Built As Boolean
+
+    <Runtime.Serialization.OnDeserialized()>
+    Private Sub Deserialized(ByVal context As Runtime.Serialization.StreamingContext)
+        Built = True
     End Sub
 End Class

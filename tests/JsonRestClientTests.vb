@@ -18,7 +18,7 @@ Public Class JsonRestClientTests
     <Fact>
     Public Sub PostedUsersComeBackFromTheService()
         Dim client As New JsonRestClient(Service)
-        Dim name As String = "Ann" & Now.Ticks
+        Dim name As String = "Zoë" & Now.Ticks
         Dim reply As DbUserList = client.ParseUser(client.PostDictionaryAsJson(New Dictionary(Of String, Object) From {{"UserField1", name}}))
         Assert.Contains(name, reply.body.Select(Function(u) u.UserField1))
         Assert.Equal(reply.body.Count, reply.ItemCount)

@@ -48,6 +48,22 @@ Public Class ScreenTests
     End Sub
 
     <Fact>
+    Public Sub PickingAnAdapterPutsItsAddressInTheCaption()
+        Dim view As NetworkInfoView = OpenNetwork({})
+        Dim caption As String = Run(Function()
+                                        Dim adapters As New DataTable
+                                        adapters.Columns.Add(ResourceStrings.GetString(-1101549167), GetType(String))
+                                        adapters.Columns.Add(ResourceStrings.GetString(-1101548099), GetType(String))
+                                        adapters.Rows.Add("first", "02FC00000001")
+                                        adapters.Rows.Add("second", "02FC00000002")
+                                        view.InterfaceComboBox.DataSource = adapters
+                                        view.InterfaceComboBox.SelectedIndex = 1
+                                        Return view.CaptionLabel.Text
+                                    End Function)
+        Assert.Equal("02FC00000002", caption)
+    End Sub
+
+    <Fact>
     Public Sub IpScreenGoesOnOnlyWithStartAutomaticallyTicked()
         Dim screen As MainForm3 = FormOf(Function(g) g.SyncResults())
         Dim view As MainView2 = screen.ContentPanel
