@@ -49,10 +49,10 @@ Public NotInheritable Class ActivationPanel
             Machines.modG.EmailId = String.Empty
         End If
         If Machines.modG.AutomateAuth Then
-            Machines.modG.Show(ApplicationInstances.GetFormGroup().anq())
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().MainForm())
             Exit Sub
         End If
-        Machines.modG.Show(ApplicationInstances.GetFormGroup().ank())
+        Machines.modG.Show(ApplicationInstances.GetFormGroup().MainForm())
     End Sub
 
     Private Sub OptionsCheck_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles OptionsCheck.CheckedChanged
@@ -152,9 +152,9 @@ Public NotInheritable Class ActivationPanel
 
     Private Sub ProgressOverlay_Closed() Handles ProgressOverlay.Closed
         If Machines.modG.AutomateAuth Then
-            Machines.modG.Show(ApplicationInstances.GetFormGroup().ani())
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().EditSettings())
         Else
-            Machines.modG.Show(ApplicationInstances.GetFormGroup().ano())
+            Machines.modG.Show(ApplicationInstances.GetFormGroup().EditSettings())
         End If
     End Sub
 

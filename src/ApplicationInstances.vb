@@ -38,20 +38,4 @@ Public NotInheritable Class FormGroup
     Public Function AutoAuthForm() As Form
         Return My.Forms.StartupNotice
     End Function
-
-    Public Function ank() As Form
-        Return MainForm()
-    End Function
-
-    Public Function anq() As Form
-        Return MainForm()
-    End Function
-
-    Public Function ano() As Form
-        Return EditSettings()
-    End Function
-
-    Public Function ani() As Form
-        Return EditSettings()
-    End Function
 End Class
