@@ -1,8 +1,7 @@
 Option Explicit On
 
 Public NotInheritable Class ActivationPanel
-    Dim cek As Object = String.Empty
-    Dim bool As Boolean
+    Dim MailSent As Boolean
     Dim SINooBaru As String
     Dim ProsesGantiSINoo As Boolean = False
     Dim WaktuGantiSINoo As DateTime
@@ -15,7 +14,7 @@ Public NotInheritable Class ActivationPanel
 
     End Sub
 
-    Private Sub UserControl1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub ActivationPanel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         If Machines.modG.IsAutoLogin Or Machines.modG.AutomateAuth Or Machines.modG.EmailId <> String.Empty Then
             ProgressOverlay.ShowLogo()
             UnlockTimer.Enabled = True
@@ -85,18 +84,18 @@ Public NotInheritable Class ActivationPanel
     End Sub
 
     Private Sub MailWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles MailWorker.DoWork
-        SINooBaru = CStr(Machines.modG.are())
+        SINooBaru = CStr(Machines.modG.NewSINumber())
 
         Dim p As New SmtpConfig("mailer@sender.example", "YOUR_SMTP_PASSWORD", "Mailer", 587, True)
         Dim Recipients() As String = {Machines.modG.EmailId}
         Dim Subject As String = "Request Ganti SI Number - " & ProductKeys.Instance.ProductKey
         Dim Body As String = "Request Ganti SI Number " & " - " & SINooBaru
-        bool = p.cg(Recipients, Subject, Body, Nothing)
+        MailSent = p.SendMail(Recipients, Subject, Body, Nothing)
     End Sub
 
     Private Sub MailWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles MailWorker.RunWorkerCompleted
         ProgressOverlay.HideLogo()
-        If bool = True Then
+        If MailSent = True Then
             MessageLabel.Text = "Sukses Request SI Number. Silahkan masukan SI Number yang baru"
 
             CodeLabel.Visible = True

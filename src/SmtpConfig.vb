@@ -23,7 +23,7 @@ Public Class SmtpConfig
     ''' <summary>
     ''' Sends the message to every recipient; True when it was sent, False on any failure.
     ''' </summary>
-    Public Function cg(ByVal recipients() As String, ByVal subject As String, ByVal body As String, ByVal attachments() As String) As Boolean
+    Public Function SendMail(ByVal recipients() As String, ByVal subject As String, ByVal body As String, ByVal attachments() As String) As Boolean
         Try
             Using message As New MailMessage()
                 message.From = New MailAddress(strUserName)

@@ -64,7 +64,7 @@ Public Module modG
     ''' <summary>
     ''' A new random 6-digit SI number.
     ''' </summary>
-    Public Function are() As Integer
+    Public Function NewSINumber() As Integer
         Return New Random().Next(100000, 1000000)
     End Function
 
