@@ -166,7 +166,7 @@ Partial Class ActivationPanel
         Me.TitleLabel.Name = "TitleLabel"
         Me.TitleLabel.Size = New System.Drawing.Size(143, 46)
         Me.TitleLabel.TabIndex = 25
-        Me.TitleLabel.Text = ResourceStrings.zf(-1101559237)
+        Me.TitleLabel.Text = ResourceStrings.GetString(-1101559237)
         Me.TitleLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'CodeBox
@@ -292,7 +292,7 @@ Partial Class ActivationPanel
         Me.WarningLabel.Name = "WarningLabel"
         Me.WarningLabel.Size = New System.Drawing.Size(473, 26)
         Me.WarningLabel.TabIndex = 61
-        Me.WarningLabel.Text = ResourceStrings.zf(-1101559170)
+        Me.WarningLabel.Text = ResourceStrings.GetString(-1101559170)
         Me.WarningLabel.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'ClearButton
@@ -305,7 +305,7 @@ Partial Class ActivationPanel
         Me.ClearButton.Name = "ClearButton"
         Me.ClearButton.Size = New System.Drawing.Size(114, 54)
         Me.ClearButton.TabIndex = 43
-        Me.ClearButton.Text = ResourceStrings.zf(-1101554427)
+        Me.ClearButton.Text = ResourceStrings.GetString(-1101554427)
         Me.ClearButton.UseVisualStyleBackColor = False
         '
         'ConfirmButton
@@ -331,7 +331,7 @@ Partial Class ActivationPanel
         Me.BackspaceButton.Name = "BackspaceButton"
         Me.BackspaceButton.Size = New System.Drawing.Size(54, 54)
         Me.BackspaceButton.TabIndex = 41
-        Me.BackspaceButton.Text = ResourceStrings.zf(-1101554326)
+        Me.BackspaceButton.Text = ResourceStrings.GetString(-1101554326)
         Me.BackspaceButton.UseVisualStyleBackColor = False
         '
         'KeyButton52
@@ -344,7 +344,7 @@ Partial Class ActivationPanel
         Me.KeyButton52.Name = "KeyButton52"
         Me.KeyButton52.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton52.TabIndex = 40
-        Me.KeyButton52.Text = ResourceStrings.zf(-1101554363)
+        Me.KeyButton52.Text = ResourceStrings.GetString(-1101554363)
         Me.KeyButton52.UseVisualStyleBackColor = False
         '
         'KeyButton37
@@ -357,7 +357,7 @@ Partial Class ActivationPanel
         Me.KeyButton37.Name = "KeyButton37"
         Me.KeyButton37.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton37.TabIndex = 39
-        Me.KeyButton37.Text = ResourceStrings.zf(-1101554340)
+        Me.KeyButton37.Text = ResourceStrings.GetString(-1101554340)
         Me.KeyButton37.UseVisualStyleBackColor = False
         '
         'KeyButton38
@@ -370,7 +370,7 @@ Partial Class ActivationPanel
         Me.KeyButton38.Name = "KeyButton38"
         Me.KeyButton38.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton38.TabIndex = 38
-        Me.KeyButton38.Text = ResourceStrings.zf(-1101554505)
+        Me.KeyButton38.Text = ResourceStrings.GetString(-1101554505)
         Me.KeyButton38.UseVisualStyleBackColor = False
         '
         'KeyButton39
@@ -383,7 +383,7 @@ Partial Class ActivationPanel
         Me.KeyButton39.Name = "KeyButton39"
         Me.KeyButton39.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton39.TabIndex = 37
-        Me.KeyButton39.Text = ResourceStrings.zf(-1101554546)
+        Me.KeyButton39.Text = ResourceStrings.GetString(-1101554546)
         Me.KeyButton39.UseVisualStyleBackColor = False
         '
         'KeyButton40
@@ -396,7 +396,7 @@ Partial Class ActivationPanel
         Me.KeyButton40.Name = "KeyButton40"
         Me.KeyButton40.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton40.TabIndex = 36
-        Me.KeyButton40.Text = ResourceStrings.zf(-1101554535)
+        Me.KeyButton40.Text = ResourceStrings.GetString(-1101554535)
         Me.KeyButton40.UseVisualStyleBackColor = False
         '
         'KeyButton41
@@ -409,7 +409,7 @@ Partial Class ActivationPanel
         Me.KeyButton41.Name = "KeyButton41"
         Me.KeyButton41.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton41.TabIndex = 35
-        Me.KeyButton41.Text = ResourceStrings.zf(-1101554448)
+        Me.KeyButton41.Text = ResourceStrings.GetString(-1101554448)
         Me.KeyButton41.UseVisualStyleBackColor = False
         '
         'KeyButton42
@@ -422,7 +422,7 @@ Partial Class ActivationPanel
         Me.KeyButton42.Name = "KeyButton42"
         Me.KeyButton42.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton42.TabIndex = 34
-        Me.KeyButton42.Text = ResourceStrings.zf(-1101554485)
+        Me.KeyButton42.Text = ResourceStrings.GetString(-1101554485)
         Me.KeyButton42.UseVisualStyleBackColor = False
         '
         'KeyButton43
@@ -435,7 +435,7 @@ Partial Class ActivationPanel
         Me.KeyButton43.Name = "KeyButton43"
         Me.KeyButton43.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton43.TabIndex = 33
-        Me.KeyButton43.Text = ResourceStrings.zf(-1101554654)
+        Me.KeyButton43.Text = ResourceStrings.GetString(-1101554654)
         Me.KeyButton43.UseVisualStyleBackColor = False
         '
         'KeyButton44
@@ -448,7 +448,7 @@ Partial Class ActivationPanel
         Me.KeyButton44.Name = "KeyButton44"
         Me.KeyButton44.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton44.TabIndex = 32
-        Me.KeyButton44.Text = ResourceStrings.zf(-1101554627)
+        Me.KeyButton44.Text = ResourceStrings.GetString(-1101554627)
         Me.KeyButton44.UseVisualStyleBackColor = False
         '
         'KeyButton29
@@ -461,7 +461,7 @@ Partial Class ActivationPanel
         Me.KeyButton29.Name = "KeyButton29"
         Me.KeyButton29.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton29.TabIndex = 31
-        Me.KeyButton29.Text = ResourceStrings.zf(-1101554668)
+        Me.KeyButton29.Text = ResourceStrings.GetString(-1101554668)
         Me.KeyButton29.UseVisualStyleBackColor = False
         '
         'KeyButton30
@@ -474,7 +474,7 @@ Partial Class ActivationPanel
         Me.KeyButton30.Name = "KeyButton30"
         Me.KeyButton30.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton30.TabIndex = 30
-        Me.KeyButton30.Text = ResourceStrings.zf(-1101554577)
+        Me.KeyButton30.Text = ResourceStrings.GetString(-1101554577)
         Me.KeyButton30.UseVisualStyleBackColor = False
         '
         'KeyButton31
@@ -487,7 +487,7 @@ Partial Class ActivationPanel
         Me.KeyButton31.Name = "KeyButton31"
         Me.KeyButton31.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton31.TabIndex = 29
-        Me.KeyButton31.Text = ResourceStrings.zf(-1101554618)
+        Me.KeyButton31.Text = ResourceStrings.GetString(-1101554618)
         Me.KeyButton31.UseVisualStyleBackColor = False
         '
         'KeyboardPanel
@@ -552,7 +552,7 @@ Partial Class ActivationPanel
         Me.KeyButton32.Name = "KeyButton32"
         Me.KeyButton32.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton32.TabIndex = 28
-        Me.KeyButton32.Text = ResourceStrings.zf(-1101554607)
+        Me.KeyButton32.Text = ResourceStrings.GetString(-1101554607)
         Me.KeyButton32.UseVisualStyleBackColor = False
         '
         'KeyButton33
@@ -565,7 +565,7 @@ Partial Class ActivationPanel
         Me.KeyButton33.Name = "KeyButton33"
         Me.KeyButton33.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton33.TabIndex = 27
-        Me.KeyButton33.Text = ResourceStrings.zf(-1101553752)
+        Me.KeyButton33.Text = ResourceStrings.GetString(-1101553752)
         Me.KeyButton33.UseVisualStyleBackColor = False
         '
         'KeyButton34
@@ -578,7 +578,7 @@ Partial Class ActivationPanel
         Me.KeyButton34.Name = "KeyButton34"
         Me.KeyButton34.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton34.TabIndex = 26
-        Me.KeyButton34.Text = ResourceStrings.zf(-1101553789)
+        Me.KeyButton34.Text = ResourceStrings.GetString(-1101553789)
         Me.KeyButton34.UseVisualStyleBackColor = False
         '
         'KeyButton35
@@ -591,7 +591,7 @@ Partial Class ActivationPanel
         Me.KeyButton35.Name = "KeyButton35"
         Me.KeyButton35.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton35.TabIndex = 25
-        Me.KeyButton35.Text = ResourceStrings.zf(-1101553766)
+        Me.KeyButton35.Text = ResourceStrings.GetString(-1101553766)
         Me.KeyButton35.UseVisualStyleBackColor = False
         '
         'KeyButton36
@@ -604,7 +604,7 @@ Partial Class ActivationPanel
         Me.KeyButton36.Name = "KeyButton36"
         Me.KeyButton36.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton36.TabIndex = 24
-        Me.KeyButton36.Text = ResourceStrings.zf(-1101553675)
+        Me.KeyButton36.Text = ResourceStrings.GetString(-1101553675)
         Me.KeyButton36.UseVisualStyleBackColor = False
         '
         'KeyButton21
@@ -617,7 +617,7 @@ Partial Class ActivationPanel
         Me.KeyButton21.Name = "KeyButton21"
         Me.KeyButton21.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton21.TabIndex = 23
-        Me.KeyButton21.Text = ResourceStrings.zf(-1101553716)
+        Me.KeyButton21.Text = ResourceStrings.GetString(-1101553716)
         Me.KeyButton21.UseVisualStyleBackColor = False
         '
         'KeyButton22
@@ -630,7 +630,7 @@ Partial Class ActivationPanel
         Me.KeyButton22.Name = "KeyButton22"
         Me.KeyButton22.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton22.TabIndex = 22
-        Me.KeyButton22.Text = ResourceStrings.zf(-1101553881)
+        Me.KeyButton22.Text = ResourceStrings.GetString(-1101553881)
         Me.KeyButton22.UseVisualStyleBackColor = False
         '
         'KeyButton23
@@ -643,7 +643,7 @@ Partial Class ActivationPanel
         Me.KeyButton23.Name = "KeyButton23"
         Me.KeyButton23.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton23.TabIndex = 21
-        Me.KeyButton23.Text = ResourceStrings.zf(-1101553858)
+        Me.KeyButton23.Text = ResourceStrings.GetString(-1101553858)
         Me.KeyButton23.UseVisualStyleBackColor = False
         '
         'KeyButton24
@@ -656,7 +656,7 @@ Partial Class ActivationPanel
         Me.KeyButton24.Name = "KeyButton24"
         Me.KeyButton24.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton24.TabIndex = 20
-        Me.KeyButton24.Text = ResourceStrings.zf(-1101553911)
+        Me.KeyButton24.Text = ResourceStrings.GetString(-1101553911)
         Me.KeyButton24.UseVisualStyleBackColor = False
         '
         'KeyButton25
@@ -669,7 +669,7 @@ Partial Class ActivationPanel
         Me.KeyButton25.Name = "KeyButton25"
         Me.KeyButton25.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton25.TabIndex = 19
-        Me.KeyButton25.Text = ResourceStrings.zf(-1101553824)
+        Me.KeyButton25.Text = ResourceStrings.GetString(-1101553824)
         Me.KeyButton25.UseVisualStyleBackColor = False
         '
         'KeyButton26
@@ -682,7 +682,7 @@ Partial Class ActivationPanel
         Me.KeyButton26.Name = "KeyButton26"
         Me.KeyButton26.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton26.TabIndex = 18
-        Me.KeyButton26.Text = ResourceStrings.zf(-1101555537)
+        Me.KeyButton26.Text = ResourceStrings.GetString(-1101555537)
         Me.KeyButton26.UseVisualStyleBackColor = False
         '
         'KeyButton27
@@ -695,7 +695,7 @@ Partial Class ActivationPanel
         Me.KeyButton27.Name = "KeyButton27"
         Me.KeyButton27.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton27.TabIndex = 17
-        Me.KeyButton27.Text = ResourceStrings.zf(-1101555545)
+        Me.KeyButton27.Text = ResourceStrings.GetString(-1101555545)
         Me.KeyButton27.UseVisualStyleBackColor = False
         '
         'KeyButton28
@@ -708,7 +708,7 @@ Partial Class ActivationPanel
         Me.KeyButton28.Name = "KeyButton28"
         Me.KeyButton28.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton28.TabIndex = 16
-        Me.KeyButton28.Text = ResourceStrings.zf(-1101555554)
+        Me.KeyButton28.Text = ResourceStrings.GetString(-1101555554)
         Me.KeyButton28.UseVisualStyleBackColor = False
         '
         'KeyButton13
@@ -721,7 +721,7 @@ Partial Class ActivationPanel
         Me.KeyButton13.Name = "KeyButton13"
         Me.KeyButton13.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton13.TabIndex = 15
-        Me.KeyButton13.Text = ResourceStrings.zf(-1101548326)
+        Me.KeyButton13.Text = ResourceStrings.GetString(-1101548326)
         Me.KeyButton13.UseVisualStyleBackColor = False
         '
         'KeyButton14
@@ -734,7 +734,7 @@ Partial Class ActivationPanel
         Me.KeyButton14.Name = "KeyButton14"
         Me.KeyButton14.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton14.TabIndex = 14
-        Me.KeyButton14.Text = ResourceStrings.zf(-1101553985)
+        Me.KeyButton14.Text = ResourceStrings.GetString(-1101553985)
         Me.KeyButton14.UseVisualStyleBackColor = False
         '
         'KeyButton15
@@ -747,7 +747,7 @@ Partial Class ActivationPanel
         Me.KeyButton15.Name = "KeyButton15"
         Me.KeyButton15.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton15.TabIndex = 13
-        Me.KeyButton15.Text = ResourceStrings.zf(-1101554026)
+        Me.KeyButton15.Text = ResourceStrings.GetString(-1101554026)
         Me.KeyButton15.UseVisualStyleBackColor = False
         '
         'KeyButton16
@@ -773,7 +773,7 @@ Partial Class ActivationPanel
         Me.KeyButton17.Name = "KeyButton17"
         Me.KeyButton17.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton17.TabIndex = 11
-        Me.KeyButton17.Text = ResourceStrings.zf(-1101553928)
+        Me.KeyButton17.Text = ResourceStrings.GetString(-1101553928)
         Me.KeyButton17.UseVisualStyleBackColor = False
         '
         'KeyButton18
@@ -786,7 +786,7 @@ Partial Class ActivationPanel
         Me.KeyButton18.Name = "KeyButton18"
         Me.KeyButton18.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton18.TabIndex = 10
-        Me.KeyButton18.Text = ResourceStrings.zf(-1101545765)
+        Me.KeyButton18.Text = ResourceStrings.GetString(-1101545765)
         Me.KeyButton18.UseVisualStyleBackColor = False
         '
         'KeyButton19
@@ -812,7 +812,7 @@ Partial Class ActivationPanel
         Me.KeyButton20.Name = "KeyButton20"
         Me.KeyButton20.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton20.TabIndex = 8
-        Me.KeyButton20.Text = ResourceStrings.zf(-1101554115)
+        Me.KeyButton20.Text = ResourceStrings.GetString(-1101554115)
         Me.KeyButton20.UseVisualStyleBackColor = False
         '
         'KeyButton9
@@ -825,7 +825,7 @@ Partial Class ActivationPanel
         Me.KeyButton9.Name = "KeyButton9"
         Me.KeyButton9.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton9.TabIndex = 7
-        Me.KeyButton9.Text = ResourceStrings.zf(-1101552695)
+        Me.KeyButton9.Text = ResourceStrings.GetString(-1101552695)
         Me.KeyButton9.UseVisualStyleBackColor = False
         '
         'KeyButton10
@@ -838,7 +838,7 @@ Partial Class ActivationPanel
         Me.KeyButton10.Name = "KeyButton10"
         Me.KeyButton10.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton10.TabIndex = 6
-        Me.KeyButton10.Text = ResourceStrings.zf(-1101552703)
+        Me.KeyButton10.Text = ResourceStrings.GetString(-1101552703)
         Me.KeyButton10.UseVisualStyleBackColor = False
         '
         'KeyButton11
@@ -851,7 +851,7 @@ Partial Class ActivationPanel
         Me.KeyButton11.Name = "KeyButton11"
         Me.KeyButton11.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton11.TabIndex = 5
-        Me.KeyButton11.Text = ResourceStrings.zf(-1101554071)
+        Me.KeyButton11.Text = ResourceStrings.GetString(-1101554071)
         Me.KeyButton11.UseVisualStyleBackColor = False
         '
         'KeyButton12
@@ -864,7 +864,7 @@ Partial Class ActivationPanel
         Me.KeyButton12.Name = "KeyButton12"
         Me.KeyButton12.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton12.TabIndex = 4
-        Me.KeyButton12.Text = ResourceStrings.zf(-1101554112)
+        Me.KeyButton12.Text = ResourceStrings.GetString(-1101554112)
         Me.KeyButton12.UseVisualStyleBackColor = False
         '
         'KeyButton8
@@ -877,7 +877,7 @@ Partial Class ActivationPanel
         Me.KeyButton8.Name = "KeyButton8"
         Me.KeyButton8.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton8.TabIndex = 3
-        Me.KeyButton8.Text = ResourceStrings.zf(-1101554086)
+        Me.KeyButton8.Text = ResourceStrings.GetString(-1101554086)
         Me.KeyButton8.UseVisualStyleBackColor = False
         '
         'KeyButton7
@@ -890,7 +890,7 @@ Partial Class ActivationPanel
         Me.KeyButton7.Name = "KeyButton7"
         Me.KeyButton7.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton7.TabIndex = 2
-        Me.KeyButton7.Text = ResourceStrings.zf(-1101552649)
+        Me.KeyButton7.Text = ResourceStrings.GetString(-1101552649)
         Me.KeyButton7.UseVisualStyleBackColor = False
         '
         'KeyButton6
@@ -903,7 +903,7 @@ Partial Class ActivationPanel
         Me.KeyButton6.Name = "KeyButton6"
         Me.KeyButton6.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton6.TabIndex = 1
-        Me.KeyButton6.Text = ResourceStrings.zf(-1101557370)
+        Me.KeyButton6.Text = ResourceStrings.GetString(-1101557370)
         Me.KeyButton6.UseVisualStyleBackColor = False
         '
         'KeyButton5
@@ -916,7 +916,7 @@ Partial Class ActivationPanel
         Me.KeyButton5.Name = "KeyButton5"
         Me.KeyButton5.Size = New System.Drawing.Size(54, 54)
         Me.KeyButton5.TabIndex = 0
-        Me.KeyButton5.Text = ResourceStrings.zf(-1101554393)
+        Me.KeyButton5.Text = ResourceStrings.GetString(-1101554393)
         Me.KeyButton5.UseVisualStyleBackColor = False
         '
         'KeyHostPanel

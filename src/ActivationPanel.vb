@@ -34,15 +34,15 @@ Public NotInheritable Class ActivationPanel
     Public Sub ValidateEntry()
         If ProgressOverlay.AutoStartCheckBox.Checked Then
             If SINooBaru = String.Empty Then
-                MessageLabel.Text = ResourceStrings.zf(-1101558385)
+                MessageLabel.Text = ResourceStrings.GetString(-1101558385)
                 Exit Sub
             End If
             If SINooBaru <> CodeBox.Text Then
-                MessageLabel.Text = ResourceStrings.zf(-1101558376)
+                MessageLabel.Text = ResourceStrings.GetString(-1101558376)
                 Exit Sub
             End If
         Else
-            If MessageModule.ShowMessage(ResourceStrings.zf(-1101558285), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
+            If MessageModule.ShowMessage(ResourceStrings.GetString(-1101558285), MsgBoxStyle.YesNo) <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
             Machines.modG.EmailId = String.Empty
@@ -169,10 +169,10 @@ Public NotInheritable Class ActivationPanel
         MsgSINoo = String.Empty
         Dim p As New Cipher
         p.setCryptoLevel = Cipher.CodecMode.Des
-        Dim dt As DataTable = SharedHelpers.QueryTable(ResourceStrings.zf(-1101554957) & SharedHelpers.ServerRootPath & ResourceStrings.zf(-1101554996) & p.EncryptString(ProductKeys.Instance.ProductKey).Replace("'", "''") & ResourceStrings.zf(-1101548376))
+        Dim dt As DataTable = SharedHelpers.QueryTable(ResourceStrings.GetString(-1101554957) & SharedHelpers.ServerRootPath & ResourceStrings.GetString(-1101554996) & p.EncryptString(ProductKeys.Instance.ProductKey).Replace("'", "''") & ResourceStrings.GetString(-1101548376))
         If SharedHelpers.HasRows(dt) Then
             Try
-                Dim message() As String = p.DecryptString(CStr(dt.Rows(0)(ResourceStrings.zf(-1101548096)))).Split(CChar(SharedHelpers.FieldSeparator))
+                Dim message() As String = p.DecryptString(CStr(dt.Rows(0)(ResourceStrings.GetString(-1101548096)))).Split(CChar(SharedHelpers.FieldSeparator))
                 MsgSINoo = message(3)
                 Machines.modG.EmailId = MsgSINoo
             Catch ex As Exception

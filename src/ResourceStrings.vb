@@ -7,8 +7,4 @@ Friend Module ResourceStrings
     Public Function GetString(ByVal id As Integer) As String
         Return id.ToString()
     End Function
-
-    Public Function zf(ByVal id As Integer) As String
-        Return GetString(id)
-    End Function
 End Module

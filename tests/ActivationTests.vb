@@ -55,7 +55,7 @@ Public Class ActivationTests
     <Fact>
     Public Sub SubmitMailsANewSiNumberThatOpensMainForm()
         Dim panel As ActivationPanel = Open(autoAlloc:=True)
-        Assert.Equal(ResourceStrings.zf(-1101558385), Confirm(panel, "123456"))
+        Assert.Equal(ResourceStrings.GetString(-1101558385), Confirm(panel, "123456"))
         Dim address As String = "hand" & Now.Ticks & "@lab.example"
         Assert.StartsWith("Sukses Request SI Number", Submit(panel, address))
         Assert.True(Run(Function() panel.CodeBox.Visible AndAlso panel.CountdownTimer.Enabled))

@@ -21,7 +21,7 @@ Public Class CommandLineTests
         Try
             Assert.True(victim.WaitForExit(30000))
             Assert.True(program.WaitForExit(60000))
-            Assert.Equal("KEY-1|" & ResourceStrings.zf(-1101558376) & "|MainForm", program.StandardOutput.ReadToEnd().Trim().Split(ControlChars.Lf).Last())
+            Assert.Equal("KEY-1|" & ResourceStrings.GetString(-1101558376) & "|MainForm", program.StandardOutput.ReadToEnd().Trim().Split(ControlChars.Lf).Last())
         Finally
             If Not victim.HasExited Then victim.Kill()
             If Not program.HasExited Then program.Kill()
