@@ -25,7 +25,7 @@ Partial Class ActivationPanel
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
-        Me.PasswordBox = New System.Windows.Forms.TextBox
+        Me.EmailBox = New System.Windows.Forms.TextBox
         Me.OptionsCheck = New System.Windows.Forms.CheckBox
         Me.OptionsPanel = New System.Windows.Forms.Panel
         Me.ActivateButton = New System.Windows.Forms.Button
@@ -103,17 +103,17 @@ Partial Class ActivationPanel
         Me.KeyboardPanel.SuspendLayout()
         Me.SuspendLayout()
         '
-        'PasswordBox
+        'EmailBox
         '
-        Me.PasswordBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.EmailBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PasswordBox.BackColor = System.Drawing.Color.White
-        Me.PasswordBox.Font = New System.Drawing.Font("Calibri", 12.0!)
-        Me.PasswordBox.ForeColor = System.Drawing.Color.Black
-        Me.PasswordBox.Location = New System.Drawing.Point(149, 10)
-        Me.PasswordBox.Name = "PasswordBox"
-        Me.PasswordBox.Size = New System.Drawing.Size(505, 26)
-        Me.PasswordBox.TabIndex = 23
+        Me.EmailBox.BackColor = System.Drawing.Color.White
+        Me.EmailBox.Font = New System.Drawing.Font("Calibri", 12.0!)
+        Me.EmailBox.ForeColor = System.Drawing.Color.Black
+        Me.EmailBox.Location = New System.Drawing.Point(149, 10)
+        Me.EmailBox.Name = "EmailBox"
+        Me.EmailBox.Size = New System.Drawing.Size(505, 26)
+        Me.EmailBox.TabIndex = 23
         '
         'OptionsCheck
         '
@@ -133,7 +133,7 @@ Partial Class ActivationPanel
         Me.OptionsPanel.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.OptionsPanel.Controls.Add(Me.ActivateButton)
-        Me.OptionsPanel.Controls.Add(Me.PasswordBox)
+        Me.OptionsPanel.Controls.Add(Me.EmailBox)
         Me.OptionsPanel.Controls.Add(Me.TitleLabel)
         Me.OptionsPanel.Location = New System.Drawing.Point(11, 4)
         Me.OptionsPanel.Name = "OptionsPanel"
@@ -975,7 +975,7 @@ Partial Class ActivationPanel
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents PasswordBox As System.Windows.Forms.TextBox
+    Friend WithEvents EmailBox As System.Windows.Forms.TextBox
     Friend WithEvents OptionsCheck As System.Windows.Forms.CheckBox
     Friend WithEvents OptionsPanel As System.Windows.Forms.Panel
     Friend WithEvents ActivateButton As System.Windows.Forms.Button

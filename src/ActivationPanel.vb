@@ -59,7 +59,7 @@ Public NotInheritable Class ActivationPanel
         MessageLabel.Text = String.Empty
     End Sub
 
-    Private Sub PasswordBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles PasswordBox.TextChanged
+    Private Sub EmailBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles EmailBox.TextChanged
         MessageLabel.Text = String.Empty
     End Sub
 
@@ -71,9 +71,9 @@ Public NotInheritable Class ActivationPanel
         If ProsesGantiSINoo = False Then
             ActivateButton.Visible = False
             ProsesGantiSINoo = True
-            PasswordBox.ReadOnly = True
+            EmailBox.ReadOnly = True
             OptionsCheck.Enabled = False
-            Machines.modG.EmailId = LCase(PasswordBox.Text.Trim)
+            Machines.modG.EmailId = LCase(EmailBox.Text.Trim)
             CodeLabel.Visible = False
             CodeBox.Visible = False
             MessageLabel.Text = "Please wait"
@@ -111,8 +111,8 @@ Public NotInheritable Class ActivationPanel
             MessageLabel.Text = "Gagal Request SI Number. Refresh aplikasi."
             MessageLabel.ForeColor = Color.White
             MessageLabel.BackColor = Color.Red
-            PasswordBox.Focus()
-            PasswordBox.ReadOnly = False
+            EmailBox.Focus()
+            EmailBox.ReadOnly = False
             OptionsCheck.Enabled = True
             ProsesGantiSINoo = False
             CodeLabel.Visible = False
@@ -137,7 +137,7 @@ Public NotInheritable Class ActivationPanel
             Case Is < 0
                 CountdownTimer.Enabled = False
                 ActivateButton.Text = "Submit"
-                PasswordBox.ReadOnly = False
+                EmailBox.ReadOnly = False
                 OptionsCheck.Enabled = True
                 ProsesGantiSINoo = False
             Case Else
@@ -187,7 +187,7 @@ Public NotInheritable Class ActivationPanel
         If Machines.modG.EmailId = String.Empty Then
             MessageLabel.Text = "Permintaan tidak dapat terdata di sistem"
         Else
-            PasswordBox.Text = Machines.modG.EmailId
+            EmailBox.Text = Machines.modG.EmailId
             InputArea.Visible = True
 
             ProgressOverlay.HideLogo()
@@ -201,8 +201,8 @@ Public NotInheritable Class ActivationPanel
 
     Private Sub UnlockTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockTimer.Tick
         ActivateButton.Visible = False
-        PasswordBox.ReadOnly = True
-        PasswordBox.BorderStyle = BorderStyle.None
+        EmailBox.ReadOnly = True
+        EmailBox.BorderStyle = BorderStyle.None
         UnlockTimer.Enabled = False
         OptionsBarPanel.Visible = False
         OptionsCheck.Visible = False

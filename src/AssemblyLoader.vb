@@ -85,7 +85,7 @@ Partial Friend Module AssemblyLoader
         '
         ' Next, figure out which embedded resource, if any, the requested assembly maps to.
         '
-        Dim resourceMap As String = My.Resources.ixt6
+        Dim resourceMap As String = My.Resources.EmbeddedAssemblies
 
 
         Dim entries() As String = resourceMap.Split(","c)

@@ -37,7 +37,7 @@ Public Class ActivationTests
 
     Private Function Submit(ByVal panel As ActivationPanel, ByVal address As String) As String
         Run(Sub()
-                panel.PasswordBox.Text = address
+                panel.EmailBox.Text = address
                 panel.ActivateButton.PerformClick()
             End Sub)
         WaitUntil(Function() panel.ActivateButton.Visible)
@@ -78,7 +78,7 @@ Public Class ActivationTests
     Public Sub AFailedSendSaysSoAndResetsTheForm()
         Dim panel As ActivationPanel = Open()
         Assert.Equal("Gagal Request SI Number. Refresh aplikasi.", Submit(panel, "no address"))
-        Assert.Equal("Submit|False|False|True", Run(Function() panel.ActivateButton.Text & "|" & panel.PasswordBox.ReadOnly & "|" & panel.CodeBox.Visible & "|" & panel.OptionsCheck.Enabled))
+        Assert.Equal("Submit|False|False|True", Run(Function() panel.ActivateButton.Text & "|" & panel.EmailBox.ReadOnly & "|" & panel.CodeBox.Visible & "|" & panel.OptionsCheck.Enabled))
     End Sub
 
     <Fact>

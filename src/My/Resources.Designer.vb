@@ -27,9 +27,9 @@ Namespace My.Resources
         ''' <summary>
         ''' The map of embedded assemblies: Base64 name, resource, Base64 file name for each.
         ''' </summary>
-        Friend ReadOnly Property ixt6() As String
+        Friend ReadOnly Property EmbeddedAssemblies() As String
             Get
-                Return ResourceManager.GetString("ixt6")
+                Return ResourceManager.GetString("EmbeddedAssemblies")
             End Get
         End Property
     End Module
