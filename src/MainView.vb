@@ -19,7 +19,6 @@ Public Class MainView
         ' Disabling the panel blocks another button click while the worker runs, since
         ' RunWorkerAsync throws if the worker is already busy.
         MainPanel.Enabled = False
-        modG.SelectedLabServerID = modG.SelectedLabServerID
         SettingsBar.ShowLogo()
         Worker.RunWorkerAsync()
 
@@ -48,12 +47,12 @@ Public Class MainView
     ''' with txLabServerID. Single quotes are doubled so the value stays one SQL string literal.
     ''' </summary>
     Private Sub Worker_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
-        Dim L As New Cipher
-        L.setCryptoLevel = Cipher.CodecMode.Standard
-        Dim DA As DataTable = (SharedHelpers.QueryTable("select txSQLServerInstance,inLabServerPort,txSQLUser,txSQLPassword from " & SharedHelpers.ServerRootPath & "T_LabService where txLabServerID='" & Replace(L.EncryptString(modG.SelectedLabServerID), "'", "''") & "'"))
+        Dim labCipher As New Cipher
+        labCipher.setCryptoLevel = Cipher.CodecMode.Standard
+        Dim labRows As DataTable = SharedHelpers.QueryTable("select txSQLServerInstance,inLabServerPort,txSQLUser,txSQLPassword from " & SharedHelpers.ServerRootPath & "T_LabService where txLabServerID='" & Replace(labCipher.EncryptString(modG.SelectedLabServerID), "'", "''") & "'")
         ' GSYNC is True only when T_LabService has a row for this server, and that picks
         ' SyncConnection over SyncCriteria.
-        modG.GSYNC = SharedHelpers.HasRows(DA)
+        modG.GSYNC = SharedHelpers.HasRows(labRows)
         SettingsBar.EnsureMinimumElapsed(10)
     End Sub
 
@@ -90,8 +89,7 @@ Public Class MainView
     ''' lands below the rows already added. Active labs therefore list first, each group in reverse
     ''' array order.
     ''' </summary>
-    Private Sub modLab_Click(sender As Object, e As System.EventArgs) Handles Me.Load
-        Dim H As Panel
+    Private Sub MainView_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         Dim i As Integer
         ' Rows built by an earlier run are cleared, so each lab is listed once.
         MainPanel.Controls.Clear()
@@ -127,15 +125,14 @@ Public Class MainView
                         Panel1.Controls.Add(Button1)
                         Panel1.Controls.Add(Button2)
                         Panel1.BackColor = Color.CornflowerBlue
-                        Dim H2 As New Panel
-                        H2.Dock = DockStyle.Bottom
-                        H2.Height = 4
-                        H2.BackColor = Color.Black
-                        H = Panel1
+                        Dim divider As New Panel
+                        divider.Dock = DockStyle.Bottom
+                        divider.Height = 4
+                        divider.BackColor = Color.Black
                         ' 54 plus 4 gives 58, which leaves room for the 4-pixel divider docked at
                         ' the bottom.
-                        Panel1.Height = H.Height + 4
-                        Panel1.Controls.Add(H2)
+                        Panel1.Height = Panel1.Height + 4
+                        Panel1.Controls.Add(divider)
                         Panel1.Dock = DockStyle.Top
                         MainPanel.Controls.Add(Panel1)
                         Panel1.BringToFront()
