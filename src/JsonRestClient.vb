@@ -4,12 +4,12 @@ Imports System.Text
 Imports System.Web.Script.Serialization
 
 Public NotInheritable Class JsonRestClient
-    Dim haServerName As String = String.Empty
+    Dim serverAddress As String = String.Empty
     ''' <summary>
     ''' serverName is used as the full request address for every POST.
     ''' </summary>
     Sub New(ByVal serverName As String)
-        haServerName = serverName
+        serverAddress = serverName
     End Sub
     Public Function ParseUser(ByVal RetJSON As String) As Machines.DbUserList
         Dim Obj As Machines.DbUserList
@@ -35,7 +35,7 @@ Public NotInheritable Class JsonRestClient
         Try
             client.Headers(HttpRequestHeader.ContentType) = "application/json"
             data = Encoding.UTF8.GetBytes(Newtonsoft.Json.JsonConvert.SerializeObject(jsonData, Newtonsoft.Json.Formatting.Indented))
-            responseData = client.UploadData(haServerName, "POST", data)
+            responseData = client.UploadData(serverAddress, "POST", data)
             response = Encoding.UTF8.GetString(responseData)
             Console.WriteLine(response)
 
@@ -60,7 +60,7 @@ Public NotInheritable Class JsonRestClient
         Try
             client.Headers(HttpRequestHeader.ContentType) = "application/json"
             data = Encoding.UTF8.GetBytes(Serializer.Serialize(jsonData))
-            responseData = client.UploadData(haServerName, "POST", data)
+            responseData = client.UploadData(serverAddress, "POST", data)
             response = Encoding.UTF8.GetString(responseData)
             Console.WriteLine(response)
 
@@ -75,12 +75,9 @@ Public NotInheritable Class JsonRestClient
         Return String.Empty
     End Function
     Public Function LoadDataTableFromFile(ByVal filePath As String) As DataTable
-        Dim JsonObj As String = filePath
         ' The file holds a JSON string whose value is itself the table's JSON, so it is
         ' deserialized twice.
-        Dim content As String = Newtonsoft.Json.JsonConvert.DeserializeObject(Of String)(System.IO.File.ReadAllText(JsonObj))
-        Dim dtTable As New DataTable
-
+        Dim content As String = Newtonsoft.Json.JsonConvert.DeserializeObject(Of String)(System.IO.File.ReadAllText(filePath))
         Return Newtonsoft.Json.JsonConvert.DeserializeObject(Of DataTable)(content)
     End Function
 
