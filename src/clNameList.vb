@@ -33,12 +33,12 @@ Public NotInheritable Class clNameIDList
 
     Public Sub Save()
 
-        Dim myFomatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
+        Dim myFormatter = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         ' Create overwrites any existing file. The stream is opened before Try, so if opening
         ' fails, Finally is not reached.
         Dim myFileStream As IO.FileStream = New IO.FileStream(filename, IO.FileMode.Create)
         Try
-            myFomatter.Serialize(myFileStream, Me)
+            myFormatter.Serialize(myFileStream, Me)
         Catch ex As System.Runtime.Serialization.SerializationException
             Console.WriteLine("running file savetf" & ex.Message)
             Throw
@@ -53,15 +53,15 @@ Public NotInheritable Class clNameIDList
         Dim mySerializer = New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter
         mySerializer.Binder = New DataFileBinder
         Dim fs As IO.FileStream = Nothing
-        Dim br As New clNameIDList
+        Dim loaded As clNameIDList
 
         ' Any failure, including a missing file, returns False and leaves the current items in
         ' place. Only the loaded items are taken, and the loaded filename is ignored.
         Try
             fs = New IO.FileStream(filename, IO.FileMode.Open)
-            br = CType(mySerializer.Deserialize(fs), clNameIDList)
+            loaded = CType(mySerializer.Deserialize(fs), clNameIDList)
             fs.Close()
-            SetItems(br.GetItems())
+            SetItems(loaded.GetItems())
             If Not fs Is Nothing Then fs.Close()
 
             Return True
