@@ -11,7 +11,7 @@ Public Class MailFields
     Private strFileName As String
     Private strFooter As String
 
-    Public Property Subject2() As String
+    Public Property Subject() As String
         Get
             Return strSubject
         End Get
@@ -20,7 +20,7 @@ Public Class MailFields
         End Set
     End Property
 
-    Public Property Recipient2() As String
+    Public Property Recipient() As String
         Get
             Return strRecipient
         End Get
@@ -29,7 +29,7 @@ Public Class MailFields
         End Set
     End Property
 
-    Public Property Sender2() As String
+    Public Property Sender() As String
         Get
             Return strSender
         End Get
@@ -38,7 +38,7 @@ Public Class MailFields
         End Set
     End Property
 
-    Public Property Body2() As String
+    Public Property Body() As String
         Get
             Return strBody
         End Get
@@ -48,9 +48,9 @@ Public Class MailFields
     End Property
 
     ''' <summary>
-    ''' Attachment2 and FileName2 are stored separately, and setting one never changes the other.
+    ''' Attachment and FileName are stored separately, and setting one never changes the other.
     ''' </summary>
-    Public Property Attachment2() As String
+    Public Property Attachment() As String
         Get
             Return strAttachment
         End Get
@@ -59,7 +59,7 @@ Public Class MailFields
         End Set
     End Property
 
-    Public Property FileName2() As String
+    Public Property FileName() As String
         Get
             Return strFileName
         End Get
@@ -68,7 +68,7 @@ Public Class MailFields
         End Set
     End Property
 
-    Public Property Footer2() As String
+    Public Property Footer() As String
         Get
             Return strFooter
         End Get
