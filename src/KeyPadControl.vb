@@ -5,11 +5,11 @@ Public Class KeyPadControl
         Me.Dock = DockStyle.Left
         ' Only keys inside pnKB at load get this handler; later ones stay inert.
         For i As Integer = 0 To pnKB.Controls.Count - 1
-            AddHandler pnKB.Controls(i).Click, AddressOf Me.btTest
+            AddHandler pnKB.Controls(i).Click, AddressOf Me.KeyButton_Click
         Next
     End Sub
 
-    Private Sub btTest(sender As Object, e As EventArgs)
+    Private Sub KeyButton_Click(sender As Object, e As EventArgs)
         If sender.Text = "" Then
             SendKeys.Send("{BS}")
             Return
