@@ -107,10 +107,10 @@ Public NotInheritable Class OsInfo
                     End If
                 End If
             ElseIf majorVersion = 6 Then
-                Dim ed As Integer
+                Dim edition As Integer
 
-                If GetProductInfo(majorVersion, minorVersion, versionInfo.ServicePackMajor, versionInfo.ServicePackMinor, ed) Then
-                    Select Case ed
+                If GetProductInfo(majorVersion, minorVersion, versionInfo.ServicePackMajor, versionInfo.ServicePackMinor, edition) Then
+                    Select Case edition
                         Case &H6
                             _osString = "Windows Business"
                         Case &H10
