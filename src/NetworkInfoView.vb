@@ -27,11 +27,11 @@ Public NotInheritable Class NetworkInfoView
             aTable.Columns.Add(ResourceStrings.GetString(-1101549167), Type.GetType(ResourceStrings.GetString(-1101548143)))
             aTable.Columns.Add(ResourceStrings.GetString(-1101548099), Type.GetType(ResourceStrings.GetString(-1101548143)))
 
-            Dim ds As NetworkInterface() = NetworkInterface.GetAllNetworkInterfaces()
-            For Each ncs As System.Net.NetworkInformation.NetworkInterface In ds
+            Dim adapters As NetworkInterface() = NetworkInterface.GetAllNetworkInterfaces()
+            For Each adapter As System.Net.NetworkInformation.NetworkInterface In adapters
                 ' Adapters without a hardware address are left out.
-                If ncs.GetPhysicalAddress().ToString.Trim <> String.Empty Then
-                    aTable.Rows.Add(ncs.Description.ToString, ncs.GetPhysicalAddress().ToString)
+                If adapter.GetPhysicalAddress().ToString.Trim <> String.Empty Then
+                    aTable.Rows.Add(adapter.Description.ToString, adapter.GetPhysicalAddress().ToString)
                 End If
             Next
 
