@@ -249,26 +249,26 @@ Imports System.IO
     Private _Delay As Double
 
     ''' <summary>
-    ''' Passes e unchanged to SharedHelpers.ReadFileBytes and stores the result in Thumbnail,
+    ''' Passes the path unchanged to SharedHelpers.ReadFileBytes and stores the result in Thumbnail,
     ''' replacing any earlier bytes. The result is always True, and anything ReadFileBytes throws
     ''' reaches the caller.
     ''' </summary>
-    Public Function TryLoadCamera(ByVal e As String) As Boolean
-      Me.Thumbnail = SharedHelpers.ReadFileBytes(e)
+    Public Function TryLoadCamera(ByVal path As String) As Boolean
+      Me.Thumbnail = SharedHelpers.ReadFileBytes(path)
       Return True
     End Function
     ''' <summary>
     ''' Same pattern as TryLoadCamera, but writes Template; always returns True.
     ''' </summary>
-    Public Function TryLoadTemplate(ByVal e As String) As Boolean
-      Me.Template = SharedHelpers.ReadFileBytes(e)
+    Public Function TryLoadTemplate(ByVal path As String) As Boolean
+      Me.Template = SharedHelpers.ReadFileBytes(path)
       Return True
     End Function
     ''' <summary>
     ''' Same pattern as TryLoadCamera, but writes Snapshot; always returns True.
     ''' </summary>
-    Public Function TryLoadSnapshot(ByVal e As String) As Boolean
-      Me.Snapshot = SharedHelpers.ReadFileBytes(e)
+    Public Function TryLoadSnapshot(ByVal path As String) As Boolean
+      Me.Snapshot = SharedHelpers.ReadFileBytes(path)
       Return True
     End Function
 

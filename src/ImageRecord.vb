@@ -59,9 +59,9 @@ Public Class ImageRecord
     ''' The bitmap is replaced before the bytes are read, so if the second read throws, the
     ''' image and bytes no longer match. Returns True whenever no exception escapes.
     ''' </summary>
-    Public Function LoadImage(ByVal m As String) As Boolean
-        _image = SharedHelpers.LoadBitmap(m)
-        SetBitImage(SharedHelpers.ReadFileBytes(m))
+    Public Function LoadImage(ByVal path As String) As Boolean
+        _image = SharedHelpers.LoadBitmap(path)
+        SetBitImage(SharedHelpers.ReadFileBytes(path))
         Return True
     End Function
 End Class
